@@ -1,0 +1,122 @@
+Imports FileEditing.FileHelpers
+Imports System.IO
+
+
+Namespace BlackOpsConfig
+Public Class FirstRunCheck
+    ''' <summary>
+    ''' Hidden labels hold state here: Label1 holds the game path, and Label2 holds a status text
+    ''' that doFolderSelect checks before opening a screen.
+    ''' </summary>
+    Private Sub FirstRunCheck_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Hide()
+        Label2.Text = "Checking if locations are already saved..."
+        Label2.Hide()
+        Label1.Hide()
+        SaveSetting(Application.ProductName, Application.ProductName, "Firstrun", "1")
+
+        Dim steamFinder As String
+        steamFinder = Environment.GetEnvironmentVariable("CPU") 'Check for 64bit OS
+        Dim steamPath As String
+        ' On 64-bit Windows the 32-bit Steam registry values sit under Wow6432Node.
+        If steamFinder = "AMD64" Then
+            steamPath = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Valve\Steam", "InstallPath", Nothing)) 'Get Steam location on x64 systems
+        Else
+            steamPath = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Valve\Steam", "InstallPath", Nothing)) 'Get steam location on x86 systems
+        End If
+        Label1.Text = steamPath & "\steamapps\common\Call of Duty Black Ops\BlackOps.exe"
+        Try
+            If (IO.File.Exists(Label1.Text)) Then
+                ' If FirstUse is unset, a found game opens Welcome; any stored value opens Main.
+                Dim game = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "")
+                If game = "" Then
+                    Label2.Text = "Game location found, skipping manual locate"
+                    ' Recorded so that a later run that cannot find the game goes straight to
+                    ' Welcome.
+                    SaveSetting(Application.ProductName, Application.ProductName, "SteamLocation", "No")
+                    Dim welcomeLaunch = New Welcome()
+                    ' ShowDialog blocks until that screen closes; only then is this form closed.
+                    welcomeLaunch.ShowDialog()
+                    Me.Hide()
+                    Me.Close()
+                Else
+                    Label2.Text = "Could not determine game location, select it manually"
+                    Dim welcomeLaunch = New Main()
+                    welcomeLaunch.ShowDialog()
+                    Me.Hide()
+                    Me.Close()
+                End If
+            Else
+                ' Comparing a String with Nothing is also true for an empty string, so a missing
+                ' or empty FirstUse both lead to manual selection.
+                If GetSetting(Application.ProductName, Application.ProductName, "FirstUse", Nothing) = Nothing Then
+                    MsgBox("The game location could not be found automatically. Please select the game executable.", MsgBoxStyle.Exclamation, "Game not found")
+                    doFolderSelect()
+                Else
+                    Label1.Text = GetSetting(Application.ProductName, Application.ProductName, "GameLoc", Nothing)
+                    Dim skipGameRun = GetSetting(Application.ProductName, Application.ProductName, "SteamLocation", "Yes")
+                    If skipGameRun = "No" Then
+                        Label2.Text = "skipping directory select"
+                        SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
+                        Dim welcomeLaunch = New Welcome()
+                        welcomeLaunch.ShowDialog()
+                        Me.Hide()
+                        Me.Close()
+                    Else
+                        Dim welcomeLaunch = New Main()
+                        welcomeLaunch.ShowDialog()
+                        Me.Hide()
+                        Me.Close()
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+        
+    End Sub
+
+    Public Sub doFolderSelect()
+        Try
+            'Begin OpenFileDialog
+            Dim setDir = Welcome.brwfldr
+            setDir.InitialDirectory = 0
+            setDir.FileName = Nothing
+            Dim initial = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "")
+            If setDir.ShowDialog() = DialogResult.OK Then
+                SaveSetting(Application.ProductName, Application.ProductName, "GameLoc", setDir.FileName)
+                Label1.Text = GetSetting(Application.ProductName, Application.ProductName, "GameLoc", Nothing)
+                Welcome.TextBox2.Text = GetSetting(Application.ProductName, Application.ProductName, "BlopsLoc", Nothing)
+                ' A missing FirstUse counts as "1" and opens Main; "0" opens Welcome and sets it
+                ' to "1"; any other value opens nothing.
+                Dim bo2run = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
+                ' The Label2 check stops each branch from opening its screen twice on this form.
+                If bo2run = "0" And Not Label2.Text = "Game Copied" Then
+                    Label2.Text = "Game Copied"
+                    SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
+                    Dim welcomeLaunch = New Welcome()
+                    welcomeLaunch.ShowDialog()
+                    Me.Hide()
+                    Me.Close()
+
+                ElseIf bo2run = "1" And Not Label2.Text = "Launching config" Then
+                    Label2.Text = "Launching config"
+                    Dim welcomeLaunch = New Main()
+                    welcomeLaunch.ShowDialog()
+                    Me.Hide()
+                    Me.Close()
+                End If
+                Welcome.tmrFix.Stop()
+            Else
+                ' Cancelling the dialog closes this form without saving a location.
+                Me.Close()
+            End If
+            setDir = Nothing
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class
+End Namespace

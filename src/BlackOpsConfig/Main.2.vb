@@ -1,0 +1,6 @@
+Namespace BlackOpsConfig
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace
