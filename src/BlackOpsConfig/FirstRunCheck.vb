@@ -27,14 +27,15 @@ Public Class FirstRunCheck
         Label1.Text = steamPath & "\steamapps\common\Call of Duty Black Ops\BlackOps.exe"
         Try
             If (IO.File.Exists(Label1.Text)) Then
-                ' If FirstUse is unset, a found game opens Welcome; any stored value opens Main.
+                ' If FirstUse is unset, a found game records SteamLocation first; either way it
+                ' opens Main.
                 Dim game = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "")
                 If game = "" Then
                     Label2.Text = "Game location found, skipping manual locate"
                     ' Recorded so that a later run that cannot find the game goes straight to
-                    ' Welcome.
+                    ' Main.
                     SaveSetting(Application.ProductName, Application.ProductName, "SteamLocation", "No")
-                    Dim welcomeLaunch = New Welcome()
+                    Dim welcomeLaunch = New Main()
                     ' ShowDialog blocks until that screen closes; only then is this form closed.
                     welcomeLaunch.ShowDialog()
                     Me.Hide()
@@ -58,7 +59,7 @@ Public Class FirstRunCheck
                     If skipGameRun = "No" Then
                         Label2.Text = "skipping directory select"
                         SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
-                        Dim welcomeLaunch = New Welcome()
+                        Dim welcomeLaunch = New Main()
                         welcomeLaunch.ShowDialog()
                         Me.Hide()
                         Me.Close()
@@ -79,22 +80,24 @@ Public Class FirstRunCheck
     Public Sub doFolderSelect()
         Try
             'Begin OpenFileDialog
-            Dim setDir = Welcome.brwfldr
+            Dim setDir = Main.brwfldr
             setDir.InitialDirectory = 0
             setDir.FileName = Nothing
             Dim initial = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "")
             If setDir.ShowDialog() = DialogResult.OK Then
                 SaveSetting(Application.ProductName, Application.ProductName, "GameLoc", setDir.FileName)
+                ' The first choice also stores FirstUse, so that a later start reuses GameLoc.
+                If initial = "" Then SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
                 Label1.Text = GetSetting(Application.ProductName, Application.ProductName, "GameLoc", Nothing)
-                Welcome.TextBox2.Text = GetSetting(Application.ProductName, Application.ProductName, "BlopsLoc", Nothing)
-                ' A missing FirstUse counts as "1" and opens Main; "0" opens Welcome and sets it
+                Main.TextBox2.Text = GetSetting(Application.ProductName, Application.ProductName, "BlopsLoc", Nothing)
+                ' A missing FirstUse counts as "1" and opens Main; "0" also opens Main and sets it
                 ' to "1"; any other value opens nothing.
                 Dim bo2run = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
                 ' The Label2 check stops each branch from opening its screen twice on this form.
                 If bo2run = "0" And Not Label2.Text = "Game Copied" Then
                     Label2.Text = "Game Copied"
                     SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
-                    Dim welcomeLaunch = New Welcome()
+                    Dim welcomeLaunch = New Main()
                     welcomeLaunch.ShowDialog()
                     Me.Hide()
                     Me.Close()
@@ -106,7 +109,7 @@ Public Class FirstRunCheck
                     Me.Hide()
                     Me.Close()
                 End If
-                Welcome.tmrFix.Stop()
+                Main.tmrFix.Stop()
             Else
                 ' Cancelling the dialog closes this form without saving a location.
                 Me.Close()

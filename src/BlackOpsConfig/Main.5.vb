@@ -5,7 +5,7 @@ Partial Public Class Main
     Inherits Form
 
     ''' <summary>
-    ''' Pushes every control's state into the config file named by SelectConfig.Label1.Text. Any
+    ''' Pushes every control's state into the config file named by FirstRunCheck.Label1.Text. Any
     ''' exception in the Try restores the file from autoexec_original and shows a warning. A setting
     ''' whose control matches no branch leaves its key unchanged.
     ''' </summary>
@@ -18,10 +18,10 @@ Partial Public Class Main
                 ' flag, so any other attributes on the config are cleared and only ReadOnly
                 ' remains.
                 Dim attributes As FileAttributes = FileAttributes.ReadOnly
-                File.SetAttributes(My.Forms.SelectConfig.Label1.Text, attributes)
+                File.SetAttributes(My.Forms.FirstRunCheck.Label1.Text, attributes)
             Else
                 ' Clears only the ReadOnly flag, leaving any other attributes as they are.
-                FileEditing.FileHelpers.RemoveFileAttribute(My.Forms.SelectConfig.Label1.Text, FileAttribute.ReadOnly)
+                FileEditing.FileHelpers.RemoveFileAttribute(My.Forms.FirstRunCheck.Label1.Text, FileAttribute.ReadOnly)
             End If
             If cbDrawFPS.Checked = True Then
                 FileEditing.FileHelpers.ReplaceSettingText("cg_drawFPS", "1")
@@ -244,7 +244,7 @@ Partial Public Class Main
             Dim str As String = "autoexec_original"
             ' Replaces the whole config with the backup text, so every change written before the
             ' failure is rolled back, not only the failing key.
-            File.WriteAllText(My.Forms.SelectConfig.Label1.Text, File.ReadAllText(str))
+            File.WriteAllText(My.Forms.FirstRunCheck.Label1.Text, File.ReadAllText(str))
             MsgBox("Failed to write to config!", MsgBoxStyle.Exclamation, "Major Warning")
         End Try
     End Sub

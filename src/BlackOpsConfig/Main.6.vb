@@ -11,8 +11,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub LoadConfigFile(sender As System.Object, e As System.EventArgs) Handles tpEditConfig.Enter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(26780)
-        ' The config path is read from Form1's Label1 text; loading and saving both depend on it.
-        Dim writer As New IO.StreamReader(Form1.Label1.Text)
+        ' The config path is read from FirstRunCheck's Label1; loading and saving both depend on it.
+        Dim writer As New IO.StreamReader(FirstRunCheck.Label1.Text)
         Dim strLine As String = Nothing
         Dim lineArray As String = Nothing
 
@@ -61,7 +61,7 @@ Partial Public Class Main
             Try
                 ' Opening with append set to False overwrites the file, so the box text becomes
                 ' the whole config file.
-                Dim writer As New IO.StreamWriter(Form1.Label1.Text, False)
+                Dim writer As New IO.StreamWriter(FirstRunCheck.Label1.Text, False)
                 writer.Write(txtConfigBox.Text)
                 writer.Close()
                 File.Delete(ResourceLoader.NativeLoader.GetString(27248))
@@ -71,7 +71,7 @@ Partial Public Class Main
             Catch
                 Dim fileReader As String = Nothing
                 fileReader = System.IO.File.ReadAllText(ResourceLoader.NativeLoader.GetString(27438))
-                System.IO.File.WriteAllText(Form1.Label1.Text, fileReader)
+                System.IO.File.WriteAllText(FirstRunCheck.Label1.Text, fileReader)
                 MsgBox(ResourceLoader.NativeLoader.GetString(27454), MsgBoxStyle.Exclamation, ResourceLoader.NativeLoader.GetString(27582))
                 File.Delete(ResourceLoader.NativeLoader.GetString(27602))
                 Call LoadSettingsIntoControls()
@@ -314,7 +314,7 @@ Partial Public Class Main
 
 
     Private Sub BrowseFolder(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        Form1.doFolderSelect()
+        FirstRunCheck.doFolderSelect()
         ' The timer is not stopped here, so every tick reloads TextBox2 from the saved setting.
         tmrFix.Start()
     End Sub

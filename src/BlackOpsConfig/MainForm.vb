@@ -35,9 +35,9 @@ Partial Public Class Main
                 HelpToolStripMenuItem1.ForeColor = Color.Black
             End If
         Else
-            ' A missing RGB key reads as 0.
-            MyBase.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB1", CStr(0))))
-            MyBase.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB2", CStr(0))))
+            ' A missing RGB key reads as the system Control colour.
+            MyBase.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB1", CStr(SystemColors.Control.ToArgb()))))
+            MyBase.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB2", CStr(SystemColors.Control.ToArgb()))))
             MnuStrTitleBar.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB3", CStr(0))))
             If MyBase.BackColor.GetBrightness() <= 0.5 Then
                 FileToolStripMenuItem1.ForeColor = Color.White
@@ -62,9 +62,9 @@ Partial Public Class Main
     ''' the designer or an earlier call left.
     ''' </summary>
     Private Sub LoadSettingsIntoControls()
-        ' The config path comes from the label on the SelectConfig form. GetAttributes throws if
+        ' The config path comes from the label on the FirstRunCheck form. GetAttributes throws if
         ' that file does not exist.
-        If ((IO.File.GetAttributes(My.Forms.SelectConfig.Label1.Text) And FileAttributes.ReadOnly) = FileAttributes.ReadOnly) Then
+        If ((IO.File.GetAttributes(My.Forms.FirstRunCheck.Label1.Text) And FileAttributes.ReadOnly) = FileAttributes.ReadOnly) Then
             cbReadOnly.Checked = True
         Else
             cbReadOnly.Checked = False

@@ -4,15 +4,15 @@ Imports BlackOpsConfig
 
 Namespace FileEditing
 ''' <summary>
-''' Every helper works on the file named in Main.Label1.Text, so that label must hold the config
-''' path first; read and write errors are swallowed.
+''' Every helper works on the file named in FirstRunCheck.Label1.Text, so that label must hold the
+''' config path first; read and write errors are swallowed.
 ''' </summary>
 Module FileHelpers
     Public Const Quote As String = """"
 
     Public Function ContainsSettingNumber(settingName As String, value As Integer) As Boolean ' Config value Is set?
         Try
-            Dim configPath As String = Main.Label1.Text
+            Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
             ' Matches only the exact form with one space; for example, name x with value 85 looks
             ' for "x 85;".
@@ -26,7 +26,7 @@ Module FileHelpers
     End Function
     Public Function ContainsSettingText(settingName As String, value As String) As Boolean
         Try
-            Dim configPath As String = Main.Label1.Text
+            Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
             If content.Contains(settingName & " " & value & ";") Then
                 Return True
@@ -38,7 +38,7 @@ Module FileHelpers
     End Function
     Public Sub ReplaceSettingNumber(settingName As String, value As Integer) ' Change int values
         Try
-            Dim configPath As String = Main.Label1.Text
+            Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
             ' The name is used as a regex without escaping; ".*;" runs to the last semicolon on
             ' the line, and every match in the file is rewritten.
@@ -51,7 +51,7 @@ Module FileHelpers
     End Sub
     Public Sub ReplaceSettingDecimal(settingName As String, value As Double) ' Change sens int values
         Try
-            Dim configPath As String = Main.Label1.Text
+            Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
             Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & ".*;")
             ' The double is written in the current culture, so 0.5 becomes "0,5" where a comma is
@@ -65,7 +65,7 @@ Module FileHelpers
     End Sub
     Public Sub ReplaceSettingText(settingName As String, value As String) ' Change string values
         Try
-            Dim configPath As String = Main.Label1.Text
+            Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
             Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & ".*;")
             Dim result As String = pattern.Replace(content.ToString(), settingName & " " & Chr(34) & value & Chr(34) & ";")
@@ -78,7 +78,7 @@ Module FileHelpers
     Public Function ReadSettingValue(settingName As String) As String ' Get value required
         Try
             Dim content As String
-            Dim configPath As String = Main.Label1.Text
+            Dim configPath As String = FirstRunCheck.Label1.Text
             content = File.ReadAllText(configPath)
             ' Only the first line that starts with the name is used, and the value must be quoted:
             ' name "abc"; yields abc. A missing name or an unquoted value returns Nothing.

@@ -1,0 +1,6 @@
+Namespace BlackOpsConfig
+Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace
