@@ -8,13 +8,10 @@ Public Class LauncherTests
         Dim titles As List(Of String) = Nothing
         Dim path As String = Nothing
         OnUiThread(Sub()
-                       Using windows As New Windows(Sub(window)
-                                                        If TypeOf window Is BlackOpsConfig.Main Then path = Global.My.MyProject.Forms.FirstRunCheck.Label1.Text
-                                                        reply(window)
-                                                    End Sub)
-                           Global.My.MyProject.Forms.FirstRunCheck.Show()
-                           titles = windows.Titles
-                       End Using
+                       titles = Answering(Sub(window)
+                                              If TypeOf window Is BlackOpsConfig.Main Then path = Global.My.MyProject.Forms.FirstRunCheck.Label1.Text
+                                              reply(window)
+                                          End Sub, AddressOf Global.My.MyProject.Forms.FirstRunCheck.Show)
                    End Sub)
         configPath = path
         Return titles

@@ -9,14 +9,6 @@ Public Class SettingsWindowTests
             Invoke(control, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs an action with each window it opens answered by reply; gives their titles.</summary>
-    Private Shared Function Answering(reply As Action(Of Form), action As Action) As List(Of String)
-        Using windows As New Windows(reply)
-            action()
-            Return windows.Titles
-        End Using
-    End Function
-
     Private Shared Function Save(main As Main) As List(Of String)
         Return Answering(AddressOf Agree, Sub() main.SaveToolStripMenuItem1.PerformClick())
     End Function

@@ -65,6 +65,14 @@ Public MustInherit Class UiTest
         Return main
     End Function
 
+    ''' <summary>Runs an action with each window it opens answered by reply; gives their titles.</summary>
+    Protected Shared Function Answering(reply As Action(Of Form), action As Action) As List(Of String)
+        Using windows As New Windows(reply)
+            action()
+            Return windows.Titles
+        End Using
+    End Function
+
     ''' <summary>Clicks the button that bears the given text somewhere on a window.</summary>
     Protected Shared Sub Press(window As Control, text As String)
         For Each control As Control In window.Controls
