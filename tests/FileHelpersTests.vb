@@ -20,17 +20,17 @@ Public Class FileHelpersTests
     End Sub
 
     <Fact>
-    Public Sub ReplacingRewritesEveryMatch()
-        Dim path As String = Use("x 1;" & vbLf & "x ""2"";" & vbLf & "y 3;" & vbLf)
+    Public Sub ReplacingRewritesEveryMatchOfTheWholeName()
+        Dim path As String = Use("x 1;" & vbLf & "x ""2"";" & vbLf & "xy 3;" & vbLf)
         FileHelpers.ReplaceSettingNumber("x", 5)
-        Assert.Equal("x 5;" & vbLf & "x 5;" & vbLf & "y 3;" & vbLf, File.ReadAllText(path))
-        FileHelpers.ReplaceSettingText("y", "t")
-        Assert.Equal("x 5;" & vbLf & "x 5;" & vbLf & "y ""t"";" & vbLf, File.ReadAllText(path))
+        Assert.Equal("x 5;" & vbLf & "x 5;" & vbLf & "xy 3;" & vbLf, File.ReadAllText(path))
+        FileHelpers.ReplaceSettingText("xy", "t")
+        Assert.Equal("x 5;" & vbLf & "x 5;" & vbLf & "xy ""t"";" & vbLf, File.ReadAllText(path))
     End Sub
 
     <Fact>
     Public Sub ReadingGivesTheFirstQuotedValueOrNothing()
-        Use("// c" & vbLf & "name ""one"";" & vbLf & "name ""two"";" & vbLf)
+        Use("// c" & vbLf & "namesake ""x"";" & vbLf & "name ""one"";" & vbLf & "name ""two"";" & vbLf)
         Assert.Equal("one", FileHelpers.ReadSettingValue("name"))
         Assert.Null(FileHelpers.ReadSettingValue("missing"))
     End Sub

@@ -50,16 +50,21 @@ Public Class LauncherTests
         Dim game As String = IO.Path.Combine(steam, "steamapps", "common", "Call of Duty Black Ops")
         Directory.CreateDirectory(game)
         File.WriteAllText(IO.Path.Combine(game, "BlackOps.exe"), Sample)
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Valve\Steam", "InstallPath", steam)
-        Try
-            Dim opened As String = Nothing
-            Dim titles = Start(Sub(window) window.Close(), opened)
-            Assert.Equal({"Black Ops Config"}, titles)
-            Assert.Equal(steam & "\steamapps\common\Call of Duty Black Ops\BlackOps.exe", opened)
-            Assert.Equal("No", Stored("SteamLocation"))
-        Finally
-            Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Valve")
-        End Try
+        ' 32-bit Windows, then 64-bit Windows, where Steam's values sit under Wow6432Node.
+        For Each setup In {({"", "SOFTWARE\Valve"}), ({"AMD64", "SOFTWARE\Wow6432Node\Valve"})}
+            Environment.SetEnvironmentVariable("PROCESSOR_ARCHITECTURE", setup(0))
+            Registry.SetValue("HKEY_LOCAL_MACHINE\" & setup(1) & "\Steam", "InstallPath", steam)
+            Try
+                Dim opened As String = Nothing
+                Dim titles = Start(Sub(window) window.Close(), opened)
+                Assert.Equal({"Black Ops Config"}, titles)
+                Assert.Equal(steam & "\steamapps\common\Call of Duty Black Ops\BlackOps.exe", opened)
+                Assert.Equal("No", Stored("SteamLocation"))
+            Finally
+                Environment.SetEnvironmentVariable("PROCESSOR_ARCHITECTURE", Nothing)
+                Registry.LocalMachine.DeleteSubKeyTree(setup(1))
+            End Try
+        Next
     End Sub
 
     <Fact>

@@ -33,17 +33,26 @@ Public Class SettingsWindowTests
 
     <Fact>
     Public Sub SaveAsksCopiesTheConfigAndWritesTheControlsIntoIt()
-        Dim path As String = Config(Sample & "r_vsync 1;" & vbLf)
+        Dim original As String = Sample & "r_vsync 1;" & vbLf & "r_multiGPU 0;" & vbLf & "r_dynamicFX 0;" & vbLf & "uav_minscale 0;" & vbLf
+        Dim path As String = Config(original)
         OnUiThread(Sub()
+                       ' Where a comma is the decimal mark, the file's points still hold.
+                       Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("de-DE")
                        Dim main = OpenSettings(path)
+                       Assert.Equal(50D, main.numUAV.Value)
                        main.cbVSync.Checked = False
+                       main.cbDynEnv.Checked = True
                        main.numAASamp.Value = 8
+                       main.numUAV.Value = 75
                        main.cbReso.Text = "1920x1080"
                        Assert.Equal({"Save", "Information"}, Save(main))
                    End Sub)
-        Assert.Equal(Sample & "r_vsync 1;" & vbLf, File.ReadAllText("C:/Config.xml"))
+        Assert.Equal(original, File.ReadAllText("C:/Config.xml"))
         Dim written As String = File.ReadAllText(path)
         Assert.Contains("r_vsync 0;", written)
+        Assert.Contains("r_multiGPU 0;", written)
+        Assert.Contains("r_dynamicFX 1;", written)
+        Assert.Contains("uav_minscale 0.75;", written)
         Assert.Contains("r_aaSamples 8;", written)
         Assert.Contains("r_customMode ""1920x1080"";", written)
     End Sub

@@ -16,7 +16,7 @@ Public Class FirstRunCheck
         SaveSetting(Application.ProductName, Application.ProductName, "Firstrun", "1")
 
         Dim steamFinder As String
-        steamFinder = Environment.GetEnvironmentVariable("CPU") 'Check for 64bit OS
+        steamFinder = Environment.GetEnvironmentVariable("PROCESSOR_ARCHITECTURE") 'Check for 64bit OS
         Dim steamPath As String
         ' On 64-bit Windows the 32-bit Steam registry values sit under Wow6432Node.
         If steamFinder = "AMD64" Then
@@ -72,7 +72,8 @@ Public Class FirstRunCheck
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Me.Close()
         End Try
         
     End Sub
@@ -117,7 +118,8 @@ Public Class FirstRunCheck
             setDir = Nothing
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Me.Close()
         End Try
     End Sub
 

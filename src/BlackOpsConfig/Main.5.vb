@@ -88,9 +88,9 @@ Partial Public Class Main
                 FileEditing.FileHelpers.ReplaceSettingNumber("ragdoll_enable", 0)
             End If
             If cbDynEnv.Checked = True Then
-                FileEditing.FileHelpers.ReplaceSettingNumber("r_multiGPU", 1)
+                FileEditing.FileHelpers.ReplaceSettingNumber("r_dynamicFX", 1)
             Else
-                FileEditing.FileHelpers.ReplaceSettingNumber("r_multiGPU", 0)
+                FileEditing.FileHelpers.ReplaceSettingNumber("r_dynamicFX", 0)
             End If
             If cbHUD.Checked = True Then
                 FileEditing.FileHelpers.ReplaceSettingNumber("cg_drawFPSLabels", 1)

@@ -20,7 +20,7 @@ Partial Public Class Main
         ' empty.
         Do While (writer.EndOfStream = False)
             strLine = writer.ReadLine
-            If lineArray = Nothing Then
+            If lineArray Is Nothing Then
                 lineArray = strLine
             Else
                 lineArray = lineArray & ResourceLoader.NativeLoader.GetString(27080) & strLine
@@ -61,9 +61,9 @@ Partial Public Class Main
             Try
                 ' Opening with append set to False overwrites the file, so the box text becomes
                 ' the whole config file.
-                Dim writer As New IO.StreamWriter(FirstRunCheck.Label1.Text, False)
-                writer.Write(txtConfigBox.Text)
-                writer.Close()
+                Using writer As New IO.StreamWriter(FirstRunCheck.Label1.Text, False)
+                    writer.Write(txtConfigBox.Text)
+                End Using
                 File.Delete(ResourceLoader.NativeLoader.GetString(27248))
                 MsgBox(ResourceLoader.NativeLoader.GetString(27264), MsgBoxStyle.Information, ResourceLoader.NativeLoader.GetString(27418))
                 Call LoadSettingsIntoControls()

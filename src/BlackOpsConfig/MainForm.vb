@@ -132,9 +132,9 @@ Partial Public Class Main
         numChatLines.Value = CDec(ReadSettingValue("ui_recentMissionCount"))
         numLights.Value = CDec(ReadSettingValue("lightmapOverrideSize"))
         ' The file holds a scalar and the control shows a percentage, for example 0.5 becomes 50.
-        numUAV.Value = CDec(CDbl(ReadSettingValue("scr_uav_scalar")) * 100)
+        numUAV.Value = CDec(Val(ReadSettingValue("scr_uav_scalar")) * 100)
         ' The file value is scaled down, for example 2000 becomes 2.
-        numChat.Value = CDec(CDbl(ReadSettingValue("con_outputSliderPos")) / 1000)
+        numChat.Value = CDec(Val(ReadSettingValue("con_outputSliderPos")) / 1000)
         numRagdoll.Value = CDec(ReadSettingValue("ragdoll_max_life"))
         numYOU.Value = CDec(ReadSettingValue("player_bloodOverlayScaleY"))
         txtGPUName.Text = ReadSettingValue("r_gpuName")

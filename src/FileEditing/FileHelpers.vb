@@ -40,9 +40,10 @@ Module FileHelpers
         Try
             Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
-            ' The name is used as a regex without escaping; ".*;" runs to the last semicolon on
+            ' The name is used as a regex without escaping and must end at a word boundary, so a
+            ' longer name that starts with it is left alone; ".*;" runs to the last semicolon on
             ' the line, and every match in the file is rewritten.
-            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & ".*;")
+            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & "\b.*;")
             Dim result As String = pattern.Replace(content.ToString(), settingName & " " & value & ";")
             File.WriteAllText(configPath, result)
         Catch ex As Exception
@@ -53,10 +54,9 @@ Module FileHelpers
         Try
             Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
-            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & ".*;")
-            ' The double is written in the current culture, so 0.5 becomes "0,5" where a comma is
-            ' the decimal mark.
-            Dim result As String = pattern.Replace(content.ToString(), settingName & " " & value & ";")
+            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & "\b.*;")
+            ' The double is written with a point whatever the culture, so 0.5 stays "0.5".
+            Dim result As String = pattern.Replace(content.ToString(), settingName & " " & value.ToString(Globalization.CultureInfo.InvariantCulture) & ";")
 
             File.WriteAllText(configPath, result)
         Catch ex As Exception
@@ -67,7 +67,7 @@ Module FileHelpers
         Try
             Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
-            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & ".*;")
+            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & "\b.*;")
             Dim result As String = pattern.Replace(content.ToString(), settingName & " " & Chr(34) & value & Chr(34) & ";")
             File.WriteAllText(configPath, result)
         Catch ex As Exception
@@ -80,9 +80,9 @@ Module FileHelpers
             Dim content As String
             Dim configPath As String = FirstRunCheck.Label1.Text
             content = File.ReadAllText(configPath)
-            ' Only the first line that starts with the name is used, and the value must be quoted:
-            ' name "abc"; yields abc. A missing name or an unquoted value returns Nothing.
-            Dim lines As String() = Regex.Split(content, "(?:\r\n|\r|\n)" + settingName + "(?:\s|.+|)")
+            ' Only the first line that starts with the whole name is used, and the value must be
+            ' quoted: name "abc"; yields abc. A missing name or an unquoted value returns Nothing.
+            Dim lines As String() = Regex.Split(content, "(?:\r\n|\r|\n)" + settingName + "\b(?:\s|.+|)")
             Dim parts As String() = lines(1).Split(""""c)
             Dim settingValue As String = parts(1)
             Return settingValue
