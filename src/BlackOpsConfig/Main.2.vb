@@ -1,6 +1,0 @@
-Namespace BlackOpsConfig
-Partial Public Class Main
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
