@@ -15,11 +15,11 @@ Public Class FirstRunCheck
         Label1.Hide()
         SaveSetting(Application.ProductName, Application.ProductName, "Firstrun", "1")
 
-        Dim steamFinder As String
-        steamFinder = Environment.GetEnvironmentVariable("PROCESSOR_ARCHITECTURE") 'Check for 64bit OS
+        Dim architecture As String
+        architecture = Environment.GetEnvironmentVariable("PROCESSOR_ARCHITECTURE") 'Check for 64bit OS
         Dim steamPath As String
         ' On 64-bit Windows the 32-bit Steam registry values sit under Wow6432Node.
-        If steamFinder = "AMD64" Then
+        If architecture = "AMD64" Then
             steamPath = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Valve\Steam", "InstallPath", Nothing)) 'Get Steam location on x64 systems
         Else
             steamPath = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Valve\Steam", "InstallPath", Nothing)) 'Get steam location on x86 systems
@@ -29,21 +29,21 @@ Public Class FirstRunCheck
             If (IO.File.Exists(Label1.Text)) Then
                 ' If FirstUse is unset, a found game records SteamLocation first; either way it
                 ' opens Main.
-                Dim game = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "")
-                If game = "" Then
+                Dim firstUse = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "")
+                If firstUse = "" Then
                     Label2.Text = "Game location found, skipping manual locate"
                     ' Recorded so that a later run that cannot find the game goes straight to
                     ' Main.
                     SaveSetting(Application.ProductName, Application.ProductName, "SteamLocation", "No")
-                    Dim welcomeLaunch = New Main()
+                    Dim settingsWindow = New Main()
                     ' ShowDialog blocks until that screen closes; only then is this form closed.
-                    welcomeLaunch.ShowDialog()
+                    settingsWindow.ShowDialog()
                     Me.Hide()
                     Me.Close()
                 Else
                     Label2.Text = "Could not determine game location, select it manually"
-                    Dim welcomeLaunch = New Main()
-                    welcomeLaunch.ShowDialog()
+                    Dim settingsWindow = New Main()
+                    settingsWindow.ShowDialog()
                     Me.Hide()
                     Me.Close()
                 End If
@@ -55,17 +55,17 @@ Public Class FirstRunCheck
                     doFolderSelect()
                 Else
                     Label1.Text = GetSetting(Application.ProductName, Application.ProductName, "GameLoc", Nothing)
-                    Dim skipGameRun = GetSetting(Application.ProductName, Application.ProductName, "SteamLocation", "Yes")
-                    If skipGameRun = "No" Then
+                    Dim steamLocation = GetSetting(Application.ProductName, Application.ProductName, "SteamLocation", "Yes")
+                    If steamLocation = "No" Then
                         Label2.Text = "skipping directory select"
                         SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
-                        Dim welcomeLaunch = New Main()
-                        welcomeLaunch.ShowDialog()
+                        Dim settingsWindow = New Main()
+                        settingsWindow.ShowDialog()
                         Me.Hide()
                         Me.Close()
                     Else
-                        Dim welcomeLaunch = New Main()
-                        welcomeLaunch.ShowDialog()
+                        Dim settingsWindow = New Main()
+                        settingsWindow.ShowDialog()
                         Me.Hide()
                         Me.Close()
                     End If
@@ -81,32 +81,32 @@ Public Class FirstRunCheck
     Public Sub doFolderSelect()
         Try
             'Begin OpenFileDialog
-            Dim setDir = Main.brwfldr
-            setDir.InitialDirectory = 0
-            setDir.FileName = Nothing
+            Dim fileDialog = Main.brwfldr
+            fileDialog.InitialDirectory = 0
+            fileDialog.FileName = Nothing
             Dim initial = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "")
-            If setDir.ShowDialog() = DialogResult.OK Then
-                SaveSetting(Application.ProductName, Application.ProductName, "GameLoc", setDir.FileName)
+            If fileDialog.ShowDialog() = DialogResult.OK Then
+                SaveSetting(Application.ProductName, Application.ProductName, "GameLoc", fileDialog.FileName)
                 ' The first choice also stores FirstUse, so that a later start reuses GameLoc.
                 If initial = "" Then SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
                 Label1.Text = GetSetting(Application.ProductName, Application.ProductName, "GameLoc", Nothing)
                 Main.TextBox2.Text = GetSetting(Application.ProductName, Application.ProductName, "BlopsLoc", Nothing)
                 ' A missing FirstUse counts as "1" and opens Main; "0" also opens Main and sets it
                 ' to "1"; any other value opens nothing.
-                Dim bo2run = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
+                Dim firstUse = GetSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
                 ' The Label2 check stops each branch from opening its screen twice on this form.
-                If bo2run = "0" And Not Label2.Text = "Game Copied" Then
+                If firstUse = "0" And Not Label2.Text = "Game Copied" Then
                     Label2.Text = "Game Copied"
                     SaveSetting(Application.ProductName, Application.ProductName, "FirstUse", "1")
-                    Dim welcomeLaunch = New Main()
-                    welcomeLaunch.ShowDialog()
+                    Dim settingsWindow = New Main()
+                    settingsWindow.ShowDialog()
                     Me.Hide()
                     Me.Close()
 
-                ElseIf bo2run = "1" And Not Label2.Text = "Launching config" Then
+                ElseIf firstUse = "1" And Not Label2.Text = "Launching config" Then
                     Label2.Text = "Launching config"
-                    Dim welcomeLaunch = New Main()
-                    welcomeLaunch.ShowDialog()
+                    Dim settingsWindow = New Main()
+                    settingsWindow.ShowDialog()
                     Me.Hide()
                     Me.Close()
                 End If
@@ -115,7 +115,7 @@ Public Class FirstRunCheck
                 ' Cancelling the dialog closes this form without saving a location.
                 Me.Close()
             End If
-            setDir = Nothing
+            fileDialog = Nothing
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)

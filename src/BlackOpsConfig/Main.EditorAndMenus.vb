@@ -12,22 +12,22 @@ Partial Public Class Main
     Private Sub LoadConfigFile(sender As System.Object, e As System.EventArgs) Handles tpEditConfig.Enter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(26780)
         ' The config path is read from FirstRunCheck's Label1; loading and saving both depend on it.
-        Dim writer As New IO.StreamReader(FirstRunCheck.Label1.Text)
+        Dim reader As New IO.StreamReader(FirstRunCheck.Label1.Text)
         Dim strLine As String = Nothing
-        Dim lineArray As String = Nothing
+        Dim configText As String = Nothing
 
         ' Lines are joined with the resource 27080 separator, and an empty file leaves the box
         ' empty.
-        Do While (writer.EndOfStream = False)
-            strLine = writer.ReadLine
-            If lineArray Is Nothing Then
-                lineArray = strLine
+        Do While (reader.EndOfStream = False)
+            strLine = reader.ReadLine
+            If configText Is Nothing Then
+                configText = strLine
             Else
-                lineArray = lineArray & ResourceLoader.NativeLoader.GetString(27080) & strLine
+                configText = configText & ResourceLoader.NativeLoader.GetString(27080) & strLine
             End If
         Loop
-        txtConfigBox.Text = lineArray 'load encapsulated configfile into the advanced menu, in an easy to read format
-        writer.Close()
+        txtConfigBox.Text = configText 'load encapsulated configfile into the advanced menu, in an easy to read format
+        reader.Close()
         ' Re-applies the current search term so the highlight and status label match the freshly
         ' loaded text.
         Try
@@ -56,7 +56,7 @@ Partial Public Class Main
     Private Sub SaveConfigFile(sender As System.Object, e As System.EventArgs) Handles Button1.Click 'saveconfig
         Dim result As DialogResult = MessageBox.Show((ResourceLoader.NativeLoader.GetString(27150)), (Text), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If result = System.Windows.Forms.DialogResult.Yes Then 'save the stuff
-            Call ResetConfigFile()
+            Call BackupConfigFile()
 
             Try
                 ' Opening with append set to False overwrites the file, so the box text becomes
@@ -117,15 +117,15 @@ Partial Public Class Main
 #End Region
 
 #Region "Descriptions"
-    Private Sub ClearDescriptionOnTabChange(sender As Object, e As System.EventArgs) Handles cbReadOnly.MouseLeave
+    Private Sub cbReadOnly_MouseLeave(sender As Object, e As System.EventArgs) Handles cbReadOnly.MouseLeave
         txtDesc.Text = ""
     End Sub
 
-    Private Sub ClearDescriptionOnSearch(sender As Object, e As System.EventArgs) Handles cbFullSc.MouseLeave
+    Private Sub cbFullSc_MouseLeave(sender As Object, e As System.EventArgs) Handles cbFullSc.MouseLeave
         txtDesc.Text = ""
     End Sub
 
-    Private Sub ClearDescriptionOnReset(sender As Object, e As System.EventArgs) Handles cbGameMus.MouseLeave
+    Private Sub cbGameMus_MouseLeave(sender As Object, e As System.EventArgs) Handles cbGameMus.MouseLeave
         txtDesc.Text = ""
     End Sub
 
@@ -138,7 +138,7 @@ Partial Public Class Main
         If RemindMeToSaveToolStripMenuItem.Checked = True Then
             Dim result As DialogResult = MessageBox.Show((ResourceLoader.NativeLoader.GetString(27680)), (ResourceLoader.NativeLoader.GetString(27790)), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If result = System.Windows.Forms.DialogResult.Yes Then 'save the stuff
-                Call ResetConfigFile()
+                Call BackupConfigFile()
                 Call SaveSettings()
             Else
                 Me.Close()
@@ -159,8 +159,8 @@ Partial Public Class Main
     Private Sub StartUpdateCheck(sender As System.Object, e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         ' The check runs on its own thread so the window stays responsive during the download; it
         ' is not a background thread, so the process stays alive until it ends.
-        Dim formUpdater As New Thread(AddressOf Me.doUpdate)
-        formUpdater.Start()
+        Dim updateThread As New Thread(AddressOf Me.doUpdate)
+        updateThread.Start()
     End Sub
 #End Region
 
@@ -184,7 +184,7 @@ Partial Public Class Main
                 Me.Text = Me.Text.Replace(ResourceLoader.NativeLoader.GetString(28322), "")
                 MsgBox(ResourceLoader.NativeLoader.GetString(28378), MsgBoxStyle.Information, ResourceLoader.NativeLoader.GetString(28440))
             End If
-        Catch uhOhexcep As Exception
+        Catch ex As Exception
             Me.Text = Me.Text.Replace(ResourceLoader.NativeLoader.GetString(28478), "")
             MsgBox(ResourceLoader.NativeLoader.GetString(28534), MsgBoxStyle.Exclamation, ResourceLoader.NativeLoader.GetString(28634))
         End Try
@@ -220,55 +220,55 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub ShowHelpDialog(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub ShowAboutBox(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         Form3.ShowDialog()
     End Sub
 
-    Private Sub ShowImageDescription(sender As Object, e As System.EventArgs) Handles cbDrawFPS.MouseEnter
+    Private Sub cbDrawFPS_MouseEnter(sender As Object, e As System.EventArgs) Handles cbDrawFPS.MouseEnter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(28666)
         pbImgPrev.BackgroundImage = ConfigImages.ImageResources.PreviewImage
     End Sub
 
     ''' <summary>
-    ''' Clears both the description and the picture set by ShowImageDescription.
+    ''' Clears both the description and the picture set by cbDrawFPS_MouseEnter.
     ''' </summary>
-    Private Sub ClearImagePreview(sender As Object, e As System.EventArgs) Handles cbDrawFPS.MouseLeave
+    Private Sub cbDrawFPS_MouseLeave(sender As Object, e As System.EventArgs) Handles cbDrawFPS.MouseLeave
         txtDesc.Text = ""
         pbImgPrev.BackgroundImage = Nothing
     End Sub
 
-    Private Sub ShowDescriptionForFile(sender As Object, e As System.EventArgs) Handles cbMultiGPU.MouseEnter
+    Private Sub cbMultiGPU_MouseEnter(sender As Object, e As System.EventArgs) Handles cbMultiGPU.MouseEnter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(28922)
     End Sub
 
-    Private Sub ClearDescriptionOnFile(sender As Object, e As System.EventArgs) Handles cbMultiGPU.MouseLeave
+    Private Sub cbMultiGPU_MouseLeave(sender As Object, e As System.EventArgs) Handles cbMultiGPU.MouseLeave
         txtDesc.Text = ""
     End Sub
 
-    Private Sub ShowDescriptionForEdit(sender As Object, e As System.EventArgs) Handles cbMultiThread.MouseEnter
+    Private Sub cbMultiThread_MouseEnter(sender As Object, e As System.EventArgs) Handles cbMultiThread.MouseEnter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(29246)
     End Sub
 
-    Private Sub ClearDescriptionOnEdit(sender As Object, e As System.EventArgs) Handles cbMultiThread.MouseLeave
+    Private Sub cbMultiThread_MouseLeave(sender As Object, e As System.EventArgs) Handles cbMultiThread.MouseLeave
         txtDesc.Text = ""
     End Sub
 
-    Private Sub ShowDescriptionForHelp(sender As Object, e As System.EventArgs) Handles Label35.MouseEnter
+    Private Sub Label35_MouseEnter(sender As Object, e As System.EventArgs) Handles Label35.MouseEnter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(29498)
     End Sub
 
-    Private Sub ClearDescriptionOnHelp(sender As Object, e As System.EventArgs) Handles Label35.MouseLeave
+    Private Sub Label35_MouseLeave(sender As Object, e As System.EventArgs) Handles Label35.MouseLeave
         txtDesc.Text = ""
     End Sub
 
     ''' <summary>
     ''' Shown on entering TabPage1; no handler here clears it.
     ''' </summary>
-    Private Sub ShowDescriptionForColor(sender As Object, e As System.EventArgs) Handles TabPage1.Enter
+    Private Sub TabPage1_Enter(sender As Object, e As System.EventArgs) Handles TabPage1.Enter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(29756)
     End Sub
 
-    Private Sub ShowDescriptionForFont(sender As Object, e As System.EventArgs) Handles Label36.MouseEnter
+    Private Sub Label36_MouseEnter(sender As Object, e As System.EventArgs) Handles Label36.MouseEnter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(30236)
     End Sub
 
@@ -276,39 +276,27 @@ Partial Public Class Main
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(30960)
     End Sub
 
-    Private Sub ShowDescriptionForSpacing(sender As Object, e As System.EventArgs) Handles Label38.MouseEnter
+    Private Sub Label38_MouseEnter(sender As Object, e As System.EventArgs) Handles Label38.MouseEnter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(31376)
     End Sub
 
-    Private Sub ShowDescriptionForBorder(sender As Object, e As System.EventArgs) Handles Label39.MouseEnter
+    Private Sub Label39_MouseEnter(sender As Object, e As System.EventArgs) Handles Label39.MouseEnter
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(32160)
     End Sub
 
-    ''' <summary>
-    ''' Clears the text from ShowDescriptionForFont, since both follow Label36.
-    ''' </summary>
-    Private Sub ClearDescriptionOnBorder(sender As Object, e As System.EventArgs) Handles Label36.MouseLeave
+    Private Sub Label36_MouseLeave(sender As Object, e As System.EventArgs) Handles Label36.MouseLeave
         txtDesc.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' Clears the text from Label37_MouseEnter.
-    ''' </summary>
-    Private Sub ClearDescriptionOnSpacing(sender As Object, e As System.EventArgs) Handles Label37.MouseLeave
+    Private Sub Label37_MouseLeave(sender As Object, e As System.EventArgs) Handles Label37.MouseLeave
         txtDesc.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' Clears the text from ShowDescriptionForSpacing, since both follow Label38.
-    ''' </summary>
-    Private Sub ClearDescriptionOnSize(sender As Object, e As System.EventArgs) Handles Label38.MouseLeave
+    Private Sub Label38_MouseLeave(sender As Object, e As System.EventArgs) Handles Label38.MouseLeave
         txtDesc.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' Clears the text from ShowDescriptionForBorder, since both follow Label39.
-    ''' </summary>
-    Private Sub ClearDescriptionOnFont(sender As Object, e As System.EventArgs) Handles Label39.MouseLeave
+    Private Sub Label39_MouseLeave(sender As Object, e As System.EventArgs) Handles Label39.MouseLeave
         txtDesc.Text = ""
     End Sub
 

@@ -151,23 +151,23 @@ Partial Public Class Main
 #Region "Mouse Hover Information in Combination with the Tooltips"
 
 
-    Private Sub ShowDescriptionOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbAllowDL.MouseEnter
+    Private Sub cbAllowDL_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbAllowDL.MouseEnter
         txtDesc.Text = "This will toggle wether or not file downloads will be allowed by the client."
     End Sub
 
-    Private Sub ShowDescriptionTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGameMus.MouseEnter
+    Private Sub cbGameMus_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGameMus.MouseEnter
         txtDesc.Text = "This will toggle the in game music at runtime."
     End Sub
 
-    Private Sub ShowDescriptionThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFullSc.MouseEnter
+    Private Sub cbFullSc_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFullSc.MouseEnter
         txtDesc.Text = "This will toggle wether your PC is ran in full screen mode or not.  This is not recommended for dual monitor users (the game will not minimize when you click away from it)."
     End Sub
 
-    Private Sub ShowDescriptionFour(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbReadOnly.MouseEnter
+    Private Sub cbReadOnly_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbReadOnly.MouseEnter
         txtDesc.Text = "This will toggle wether to make your config file read only.  If read only, your file cannot be overwritten."
     End Sub
 
-    Private Sub ShowDescriptionFive(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pgNameCreator.Enter
+    Private Sub pgNameCreator_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pgNameCreator.Enter
         txtDesc.Text = "Step 1: Enter your player’s name in the box below. " & Chr(13) & "Step 2: Enter any clan tag in 4 characters or fewer into the clan tag text box. " & Chr(13) & "Step 3: Click on the ""Update Name"" button to create your name. " & Chr(13) & "Step 4: Enter in your desired start tag into the CVars name box." & Chr(13) & "Step 5: To finish click on the ""Copy Name"" button to copy and create the code."
     End Sub
 
