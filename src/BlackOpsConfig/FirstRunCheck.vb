@@ -15,8 +15,7 @@ Public Class FirstRunCheck
         Label1.Hide()
         SaveSetting(Application.ProductName, Application.ProductName, "Firstrun", "1")
 
-        Dim architecture As String
-        architecture = Environment.GetEnvironmentVariable("PROCESSOR_ARCHITECTURE") 'Check for 64bit OS
+        Dim architecture As String = Environment.GetEnvironmentVariable("PROCESSOR_ARCHITECTURE") 'Check for 64bit OS
         Dim steamPath As String
         ' On 64-bit Windows the 32-bit Steam registry values sit under Wow6432Node.
         If architecture = "AMD64" Then
@@ -115,7 +114,6 @@ Public Class FirstRunCheck
                 ' Cancelling the dialog closes this form without saving a location.
                 Me.Close()
             End If
-            fileDialog = Nothing
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)

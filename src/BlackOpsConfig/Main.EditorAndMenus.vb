@@ -69,9 +69,8 @@ Partial Public Class Main
                 Call LoadSettingsIntoControls()
                 pgMain.SelectedTab = pgCommonSettings
             Catch
-                Dim fileReader As String = Nothing
-                fileReader = System.IO.File.ReadAllText(ResourceLoader.NativeLoader.GetString(27438))
-                System.IO.File.WriteAllText(FirstRunCheck.Label1.Text, fileReader)
+                Dim backupText As String = System.IO.File.ReadAllText(ResourceLoader.NativeLoader.GetString(27438))
+                System.IO.File.WriteAllText(FirstRunCheck.Label1.Text, backupText)
                 MsgBox(ResourceLoader.NativeLoader.GetString(27454), MsgBoxStyle.Exclamation, ResourceLoader.NativeLoader.GetString(27582))
                 File.Delete(ResourceLoader.NativeLoader.GetString(27602))
                 Call LoadSettingsIntoControls()

@@ -48,7 +48,7 @@ Partial Public Class Main
         lblPlName.Text = txtPlName.Text
         ' The file gets the cleaned clan tag alone, without the "¡" marks shown in the label and
         ' without the player name.
-        File.WriteAllText("c:\CODSTUFF.txt",txtClanTag.Text.ToString())
+        File.WriteAllText("c:\CODSTUFF.txt",txtClanTag.Text)
     End Sub
 
     Private Sub txtDesc_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDesc.Enter
@@ -319,11 +319,9 @@ Partial Public Class Main
         If File.Exists("C:\Config.xml") Then
             File.Delete("C:\Config.xml")
         End If
-        Dim contents As String
         ' The source path is whatever text FirstRunCheck.Label1 holds when this runs; an empty or
         ' missing path makes ReadAllText throw.
-        Dim path As String = FirstRunCheck.Label1.Text()
-        contents = File.ReadAllText(path)
+        Dim contents As String = File.ReadAllText(FirstRunCheck.Label1.Text)
         ' The copy is the source text as-is, written with WriteAllText's default encoding rather
         ' than the source's own bytes.
         File.WriteAllText("C:\Config.xml", contents)

@@ -20,7 +20,7 @@ Partial Public Class Main
         txtDesc.ReadOnly = True
         txtDesc.Text = "Name Of Player"
         ' A missing key defaults to "0", so the stored RGB colours are used.
-        If GetSetting(Application.ProductName, Application.ProductName, "UseDefaultColors", CStr(0)) = "1" Then
+        If GetSetting(Application.ProductName, Application.ProductName, "UseDefaultColors", "0") = "1" Then
             MyBase.BackColor = Color.FromKnownColor(KnownColor.Control)
             MnuStrTitleBar.BackColor = Color.FromKnownColor(KnownColor.Control)
             ' Menu text turns white on dark backgrounds (brightness 0.5 or less) and black
@@ -38,7 +38,7 @@ Partial Public Class Main
             ' A missing RGB key reads as the system Control colour.
             MyBase.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB1", CStr(SystemColors.Control.ToArgb()))))
             MyBase.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB2", CStr(SystemColors.Control.ToArgb()))))
-            MnuStrTitleBar.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB3", CStr(0))))
+            MnuStrTitleBar.BackColor = Color.FromArgb(CInt(GetSetting(Application.ProductName, Application.ProductName, "RGB3", "0")))
             If MyBase.BackColor.GetBrightness() <= 0.5 Then
                 FileToolStripMenuItem1.ForeColor = Color.White
                 EditToolStripMenuItem1.ForeColor = Color.White
@@ -168,7 +168,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub pgNameCreator_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pgNameCreator.Enter
-        txtDesc.Text = "Step 1: Enter your player’s name in the box below. " & Chr(13) & "Step 2: Enter any clan tag in 4 characters or fewer into the clan tag text box. " & Chr(13) & "Step 3: Click on the ""Update Name"" button to create your name. " & Chr(13) & "Step 4: Enter in your desired start tag into the CVars name box." & Chr(13) & "Step 5: To finish click on the ""Copy Name"" button to copy and create the code."
+        txtDesc.Text = "Step 1: Enter your player’s name in the box below. " & vbCr & "Step 2: Enter any clan tag in 4 characters or fewer into the clan tag text box. " & vbCr & "Step 3: Click on the ""Update Name"" button to create your name. " & vbCr & "Step 4: Enter in your desired start tag into the CVars name box." & vbCr & "Step 5: To finish click on the ""Copy Name"" button to copy and create the code."
     End Sub
 
     ''' <summary>

@@ -17,8 +17,7 @@ Partial Public Class Main
                 ' File.SetAttributes replaces the file's whole attribute set rather than adding a
                 ' flag, so any other attributes on the config are cleared and only ReadOnly
                 ' remains.
-                Dim attributes As FileAttributes = FileAttributes.ReadOnly
-                File.SetAttributes(My.Forms.FirstRunCheck.Label1.Text, attributes)
+                File.SetAttributes(My.Forms.FirstRunCheck.Label1.Text, FileAttributes.ReadOnly)
             Else
                 ' Clears only the ReadOnly flag, leaving any other attributes as they are.
                 FileEditing.FileHelpers.RemoveFileAttribute(My.Forms.FirstRunCheck.Label1.Text, FileAttribute.ReadOnly)
@@ -241,10 +240,9 @@ Partial Public Class Main
             ' The backup name is relative, so it resolves against the current working directory.
             ' If that copy cannot be read, the exception is raised inside this Catch block and
             ' goes up to the caller.
-            Dim str As String = "autoexec_original"
             ' Replaces the whole config with the backup text, so every change written before the
             ' failure is rolled back, not only the failing key.
-            File.WriteAllText(My.Forms.FirstRunCheck.Label1.Text, File.ReadAllText(str))
+            File.WriteAllText(My.Forms.FirstRunCheck.Label1.Text, File.ReadAllText("autoexec_original"))
             MsgBox("Failed to write to config!", MsgBoxStyle.Exclamation, "Major Warning")
         End Try
     End Sub

@@ -3,8 +3,6 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     Public Function GetUserName() As String
-        Dim userName As String
-        Dim result As Integer
         ' The buffer is filled with spaces rather than nulls, so a null found later in it can only
         ' come from the call on the next line.
         Dim buffer As String = New String(" "c, 50)
@@ -12,12 +10,11 @@ Partial Public Class Main
         ' call.
         Dim size As Integer = 50
         ' Calls the two-argument overload of the same name with the buffer and its size.
-        result = Me.GetUserName(buffer, size)
+        GetUserName(buffer, size)
         ' Keeps only the text before the first null character, e.g. "Player" plus a null and
         ' trailing spaces gives IndexOf 6 and returns "Player". If the buffer holds no null,
         ' IndexOf returns -1 and Substring throws ArgumentOutOfRangeException.
-        userName = buffer.Substring(0, buffer.IndexOf(Chr(0)))
-        Return userName
+        Return buffer.Substring(0, buffer.IndexOf(vbNullChar))
     End Function
 End Class
 End Namespace

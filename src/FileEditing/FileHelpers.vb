@@ -43,8 +43,8 @@ Module FileHelpers
             ' The name is used as a regex without escaping and must end at a word boundary, so a
             ' longer name that starts with it is left alone; ".*;" runs to the last semicolon on
             ' the line, and every match in the file is rewritten.
-            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & "\b.*;")
-            Dim result As String = pattern.Replace(content.ToString(), settingName & " " & value & ";")
+            Dim pattern As New Regex(settingName & "\b.*;")
+            Dim result As String = pattern.Replace(content, settingName & " " & value & ";")
             File.WriteAllText(configPath, result)
         Catch ex As Exception
             Exit Sub
@@ -54,9 +54,9 @@ Module FileHelpers
         Try
             Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
-            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & "\b.*;")
+            Dim pattern As New Regex(settingName & "\b.*;")
             ' The double is written with a point whatever the culture, so 0.5 stays "0.5".
-            Dim result As String = pattern.Replace(content.ToString(), settingName & " " & value.ToString(Globalization.CultureInfo.InvariantCulture) & ";")
+            Dim result As String = pattern.Replace(content, settingName & " " & value.ToString(Globalization.CultureInfo.InvariantCulture) & ";")
 
             File.WriteAllText(configPath, result)
         Catch ex As Exception
@@ -67,8 +67,8 @@ Module FileHelpers
         Try
             Dim configPath As String = FirstRunCheck.Label1.Text
             Dim content As String = File.ReadAllText(configPath)
-            Dim pattern As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex(settingName & "\b.*;")
-            Dim result As String = pattern.Replace(content.ToString(), settingName & " " & Chr(34) & value & Chr(34) & ";")
+            Dim pattern As New Regex(settingName & "\b.*;")
+            Dim result As String = pattern.Replace(content, settingName & " " & Quote & value & Quote & ";")
             File.WriteAllText(configPath, result)
         Catch ex As Exception
             Exit Sub
