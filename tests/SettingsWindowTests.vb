@@ -117,6 +117,7 @@ Public Class SettingsWindowTests
                        main.TextBox1.Text = "no such name"
                        Assert.Equal("27650", main.Label34.Text)
                        main.txtConfigBox.Text = "// edited" & vbLf & "r_vsync 1;"
+                       main.Button1.Focus()
                        Assert.Equal({"Black Ops Config", "27418"},
                                     Answering(AddressOf Agree, Sub() main.Button1.PerformClick()))
                        Assert.True(main.cbVSync.Checked)

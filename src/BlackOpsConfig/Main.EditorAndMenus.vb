@@ -6,10 +6,11 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs each time the edit tab is entered, so any unsaved text in the box is replaced by the
+    ''' Runs each time the edit tab is opened, so any unsaved text in the box is replaced by the
     ''' file on disk.
     ''' </summary>
-    Private Sub LoadConfigFile(sender As System.Object, e As System.EventArgs) Handles tpEditConfig.Enter
+    Private Sub LoadConfigFile(sender As System.Object, e As System.EventArgs) Handles pgMain.SelectedIndexChanged
+        If pgMain.SelectedTab IsNot tpEditConfig Then Exit Sub
         txtDesc.Text = ResourceLoader.NativeLoader.GetString(26780)
         ' The config path is read from FirstRunCheck's Label1; loading and saving both depend on it.
         Dim reader As New IO.StreamReader(FirstRunCheck.Label1.Text)
